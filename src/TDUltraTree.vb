@@ -32,7 +32,7 @@ Public Class TDUltraTree
 
         ' The form is shown first so that it is on screen while the file loads.
         Me.Show()
-        Open_TariffData_XMLToGUI("E:\RD\UltraTreeControl\UltraTreeControl\bin\" & "\TariffData.xml")
+        Open_TariffData_XMLToGUI(modConstants.gstr_Generic_ApplicationDirectory & "\" & modConstants.gstrTariffDataFileNameDefault)
 
     End Sub
 
@@ -84,7 +84,7 @@ Public Class TDUltraTree
 
                     ' Only the time band section is read. Other children of TariffData are
                     ' skipped.
-                    If xmlNode_ReturnNodeL1.Name = "Time Band List" Then
+                    If xmlNode_ReturnNodeL1.Name = modConstants.gstrXML_TariffData_TimeBandList Then
                         int_L2NodeCount = xmlNode_ReturnNodeL1.ChildNodes.Count
                         For int_L2NodeIndex = 0 To int_L2NodeCount - 1
                             ' Nodes(0).Nodes(0) is the designer's "Time Band List" node under
@@ -134,9 +134,8 @@ Public Class TDUltraTree
 
             mdat_TimeStop = Now()
             mts_TimeSpan = mdat_TimeStop.Subtract(mdat_TimeStart)
-            ' Seconds is only the seconds part of the span, 0 to 59. For example, 75 seconds shows
-            ' as 15.
-            MessageBox.Show("Elapsed time in seconds: " & mts_TimeSpan.Seconds.ToString)
+            ' TotalSeconds counts the whole span, so 75 seconds shows as 75.
+            MessageBox.Show("Elapsed time in seconds: " & Int(mts_TimeSpan.TotalSeconds).ToString)
             Me.UTTariffData.ExpandAll(Infragistics.Win.UltraWinTree.ExpandAllType.Always)
             '----------------------------------------------
         Catch ex As Exception
