@@ -139,6 +139,7 @@ Public Class TDUltraTree
             Me.UTTariffData.ExpandAll(Infragistics.Win.UltraWinTree.ExpandAllType.Always)
             '----------------------------------------------
         Catch ex As Exception
+            Me.UTTariffData.EndUpdate()
             MessageBox.Show(ex.Message, "Open TariffData XML To GUI", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
 

@@ -67,6 +67,8 @@ Public Class TDUltraTreeTests
         Dim titles As List(Of String) = ShowWithBands(form, String.Format(Band, "Peak", "", "<EndDay>Friday</EndDay>") & String.Format(Band, "Broken", "", ""))
         Assert.Equal({"Open TariffData XML To GUI"}, titles)
         Assert.Equal({"Peak"}, TimeBandList(form).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+        TimeBandList(form).TreeView.Nodes(0).ExpandAll()
+        Assert.True(TimeBandList(form).Nodes(0).IsVisible)
         Assert.Equal("Peak", form.mstruct_TariffData_TimeBandComponent(1).Name)
         Assert.Null(form.mstruct_TariffData_TimeBandComponent(1).Type)
         form.Close()
