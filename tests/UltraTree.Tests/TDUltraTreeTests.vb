@@ -66,9 +66,10 @@ Public Class TDUltraTreeTests
         Dim form As New TDUltraTree
         Dim titles As List(Of String) = ShowWithBands(form, String.Format(Band, "Peak", "", "<EndDay>Friday</EndDay>") & String.Format(Band, "Broken", "", ""))
         Assert.Equal({"Open TariffData XML To GUI"}, titles)
-        Assert.Equal({"Peak"}, TimeBandList(form).Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
-        TimeBandList(form).TreeView.Nodes(0).ExpandAll()
-        Assert.True(TimeBandList(form).Nodes(0).IsVisible)
+        Dim list As TreeNode = TimeBandList(form)
+        Assert.Equal({"Peak"}, list.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
+        list.TreeView.Nodes(0).ExpandAll()
+        Assert.True(list.Nodes(0).IsVisible)
         Assert.Equal("Peak", form.mstruct_TariffData_TimeBandComponent(1).Name)
         Assert.Null(form.mstruct_TariffData_TimeBandComponent(1).Type)
         form.Close()
