@@ -47,7 +47,7 @@ Public Class TDUltraTreeTests
     <Fact>
     Public Sub LoadAddsEachBandUnderTimeBandList()
         Dim form As New TDUltraTree
-        Dim titles As List(Of String) = ShowWithBands(form, String.Format(Band, "Peak &amp;amp; Off&amp;lt;1&amp;gt;", "<Type>Normal</Type>", "<EndDay>Friday</EndDay>") &
+        Dim titles As List(Of String) = ShowWithBands(form, String.Format(Band, "Peak &amp; Off&lt;1&gt;", "<Type>Normal</Type>", "<EndDay>Friday</EndDay>") &
                                                             String.Format(Band, "Xmas", "<Type>Special</Type><SpecialDate>2026-12-25</SpecialDate>", "<EndDay>Sunday</EndDay>"))
         Dim list As TreeNode = TimeBandList(form)
         Assert.Equal({"Peak & Off<1>", "Xmas"}, list.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text))
