@@ -51,15 +51,11 @@ Public Class TDUltraTree
 
         Dim InstanceNode_L1 As Infragistics.Win.UltraWinTree.UltraTreeNode
         Dim InstanceNode_L2 As Infragistics.Win.UltraWinTree.UltraTreeNode
-        Dim InstanceNode_L3 As Infragistics.Win.UltraWinTree.UltraTreeNode
-        Dim ReturnNode_L1 As Infragistics.Win.UltraWinTree.UltraTreeNode
 
         Dim xmlDoc_Current As New System.Xml.XmlDocument()
         Dim xmlNode_Down As System.Xml.XmlNode
         Dim xmlNode_ReturnNodeL1 As Xml.XmlNode
         Dim xmlNode_ReturnNodeL2 As Xml.XmlNode
-
-        ReturnNode_L1 = Me.UTTariffData.ActiveNode
 
         Try
             ' Slot 0 is never filled because the counter is raised before each store, so band n

@@ -39,12 +39,6 @@ Namespace Infragistics.Win.UltraWinTree
             End Set
         End Property
 
-        Public ReadOnly Property ActiveNode As UltraTreeNode
-            Get
-                Return CType(SelectedNode, UltraTreeNode)
-            End Get
-        End Property
-
         Public Overloads Sub ExpandAll(ByVal type As ExpandAllType)
             ExpandAll()
         End Sub
