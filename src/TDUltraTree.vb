@@ -101,20 +101,20 @@ Public Class TDUltraTree
                                 ' required. If one is missing, SelectSingleNode returns Nothing
                                 ' and the exception goes to the Catch below, so loading stops
                                 ' after the bands already stored.
-                                mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).Name = xmlNode_ReturnNodeL2.SelectSingleNode("Name").InnerText.ToString
+                                mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).Name = xmlNode_ReturnNodeL2.SelectSingleNode("Name").InnerText
                                 ' Type and SpecialDate are optional and stay Nothing when absent.
                                 If xmlNode_ReturnNodeL2.SelectSingleNode("Type") IsNot Nothing Then
-                                    mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).Type = xmlNode_ReturnNodeL2.SelectSingleNode("Type").InnerText.ToString
+                                    mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).Type = xmlNode_ReturnNodeL2.SelectSingleNode("Type").InnerText
                                 End If
                                 If xmlNode_ReturnNodeL2.SelectSingleNode("SpecialDate") IsNot Nothing Then
-                                    mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).SpecialDate = xmlNode_ReturnNodeL2.SelectSingleNode("SpecialDate").InnerText.ToString
+                                    mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).SpecialDate = xmlNode_ReturnNodeL2.SelectSingleNode("SpecialDate").InnerText
                                 End If
-                                mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).StartTime = xmlNode_ReturnNodeL2.SelectSingleNode("StartTime").InnerText.ToString
-                                mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).EndTime = xmlNode_ReturnNodeL2.SelectSingleNode("EndTime").InnerText.ToString
-                                mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).StartDay = xmlNode_ReturnNodeL2.SelectSingleNode("StartDay").InnerText.ToString
-                                mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).EndDay = xmlNode_ReturnNodeL2.SelectSingleNode("EndDay").InnerText.ToString
-                                mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).Desc = xmlNode_ReturnNodeL2.SelectSingleNode("Desc").InnerText.ToString
-                                InstanceNode_L2.Text = xmlNode_ReturnNodeL2.SelectSingleNode("Name").InnerText.ToString
+                                mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).StartTime = xmlNode_ReturnNodeL2.SelectSingleNode("StartTime").InnerText
+                                mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).EndTime = xmlNode_ReturnNodeL2.SelectSingleNode("EndTime").InnerText
+                                mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).StartDay = xmlNode_ReturnNodeL2.SelectSingleNode("StartDay").InnerText
+                                mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).EndDay = xmlNode_ReturnNodeL2.SelectSingleNode("EndDay").InnerText
+                                mstruct_TariffData_TimeBandComponent(mint_TariffData_NodeCountTimeBand).Desc = xmlNode_ReturnNodeL2.SelectSingleNode("Desc").InnerText
+                                InstanceNode_L2.Text = xmlNode_ReturnNodeL2.SelectSingleNode("Name").InnerText
                             End If
                             InstanceNode_L1.Nodes.Add(InstanceNode_L2)
                         Next int_L2NodeIndex

@@ -2117,7 +2117,7 @@ Public Class modConstants
 #End Region
 
     'directory for root in FTP
-    Public Shared gstr_Generic_ApplicationDirectory As String = System.IO.Path.GetDirectoryName(Application.ExecutablePath).ToString
+    Public Shared gstr_Generic_ApplicationDirectory As String = System.IO.Path.GetDirectoryName(Application.ExecutablePath)
 
 #Region "ServiceConfiguration Directories/Constants"
     ''' <summary>
